@@ -790,8 +790,6 @@ Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4c
                 '小数点以下がない場合
                 Select Case strWORK.Length
                     Case Is < 2
-                        strWORK = "00" + strWORK
-                    Case Is < 3
                         strWORK = "0" + strWORK
                 End Select
             End If
