@@ -2,9 +2,7 @@
 Public Class ChipTests
 
     Private Shared Function Read(ByVal f As Form, ByVal ParamArray indices() As Integer) As String
-        Choose(f, "Cmb_4chip", indices)
-        Assert.Null(ClickMsg(f, "CR4_SUM"))
-        Return Ctl(Of TextBox)(f, "ANS_CR4").Text
+        Return Compute(f, "Cmb_4chip", "CR4_SUM", "ANS_CR4", indices)
     End Function
 
     <Fact>

@@ -4,20 +4,15 @@ Public Class ColourCodeTests
     <Fact>
     Public Sub FourBand_ResistorValue()
         Dim f = OpenMain()
-        Choose(f, "Cmb_4color", 5, 8, 3)
-        Assert.Null(ClickMsg(f, "AR_SUM"))
-        Assert.Equal("4.7KΩ", Ctl(Of TextBox)(f, "ANS_AR").Text)
-        Choose(f, "Cmb_4color", 5, 8, 11)
-        Assert.Null(ClickMsg(f, "AR_SUM"))
-        Assert.Equal("4.7Ω", Ctl(Of TextBox)(f, "ANS_AR").Text)
+        Assert.Equal("4.7KΩ", Compute(f, "Cmb_4color", "AR_SUM", "ANS_AR", 5, 8, 3))
+        Assert.Equal("4.7Ω", Compute(f, "Cmb_4color", "AR_SUM", "ANS_AR", 5, 8, 11))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub FourBand_MissingBandShowsMessageAndKeepsResult()
         Dim f = OpenMain()
-        Choose(f, "Cmb_4color", 5, 8, 3)
-        Assert.Null(ClickMsg(f, "AR_SUM"))
+        Compute(f, "Cmb_4color", "AR_SUM", "ANS_AR", 5, 8, 3)
         Choose(f, "Cmb_4color", 0)
         Assert.Equal("第１色が選択されていません。", ClickMsg(f, "AR_SUM"))
         Assert.Equal("4.7KΩ", Ctl(Of TextBox)(f, "ANS_AR").Text)
@@ -29,9 +24,7 @@ Public Class ColourCodeTests
     <Fact>
     Public Sub FourBand_CapacitorValue()
         Dim f = OpenMain()
-        Choose(f, "Cmb_4color", 2, 1, 4)
-        Assert.Null(ClickMsg(f, "AC_SUM"))
-        Assert.Equal("10ｎＦ", Ctl(Of TextBox)(f, "ANS_AR").Text)
+        Assert.Equal("10ｎＦ", Compute(f, "Cmb_4color", "AC_SUM", "ANS_AR", 2, 1, 4))
         f.Close()
     End Sub
 
@@ -53,9 +46,7 @@ Public Class ColourCodeTests
         Choose(f, "Cmb_5color", 5, 8, 1, 0)
         Assert.Equal("第４色が選択されていません。", ClickMsg(f, "AR5_SUM"))
         Assert.Equal("", Ctl(Of TextBox)(f, "ANS_AR5").Text)
-        Choose(f, "Cmb_5color", 5, 8, 1, 2)
-        Assert.Null(ClickMsg(f, "AR5_SUM"))
-        Assert.Equal("4.7KΩ", Ctl(Of TextBox)(f, "ANS_AR5").Text)
+        Assert.Equal("4.7KΩ", Compute(f, "Cmb_5color", "AR5_SUM", "ANS_AR5", 5, 8, 1, 2))
         f.Close()
     End Sub
 

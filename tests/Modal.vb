@@ -24,6 +24,15 @@ Friend Module Modal
         Next
     End Sub
 
+    ''' <summary>
+    ''' Chooses the entries, clicks the button with no message box expected, and reads the result box.
+    ''' </summary>
+    Function Compute(ByVal f As Form, ByVal prefix As String, ByVal button As String, ByVal result As String, ByVal ParamArray indices() As Integer) As String
+        Choose(f, prefix, indices)
+        Assert.Null(ClickMsg(f, button))
+        Return Ctl(Of TextBox)(f, result).Text
+    End Function
+
     ''' <summary>The five band values of a band control, joined with commas.</summary>
     Function Bands(ByVal f As Form, ByVal name As String) As String
         Dim c = Ctl(Of ctrl4color.ctrl4color)(f, name)
