@@ -35,6 +35,10 @@ Public Class ColourCodeTests
         Assert.Equal("J±５％", Ctl(Of TextBox)(f, "ANS_AR_RK").Text)
         Ctl(Of ComboBox)(f, "Cmb_AR_RANK1").SelectedIndex = 3
         Assert.Equal("JC", Ctl(Of TextBox)(f, "ANS_AR_RK").Text)
+        Ctl(Of ComboBox)(f, "Cmb_AR_RANK1").SelectedIndex = 5
+        Assert.Equal("JR", Ctl(Of TextBox)(f, "ANS_AR_RK").Text)
+        Ctl(Of ComboBox)(f, "Cmb_AR_RANK1").SelectedIndex = 10
+        Assert.Equal("MR", Ctl(Of TextBox)(f, "ANS_AR_RK").Text)
         Ctl(Of ComboBox)(f, "Cmb_AR5_RANK2").SelectedIndex = 3
         Assert.Equal("F±１％", Ctl(Of TextBox)(f, "ANS_AR5_RK").Text)
         f.Close()

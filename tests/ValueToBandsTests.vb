@@ -41,6 +41,10 @@ Public Class ValueToBandsTests
         Assert.Equal("0,4,7,-1,99", Convert(f, 5, "4.7", 0))
         Assert.Equal("4,7,0,1,99", Convert(f, 5, "4700", 0))
         Assert.Equal("0,4,7,0,99", Convert(f, 5, "47", 0))
+        ' A digit the three bands cannot hold is rejected, not dropped.
+        Ctl(Of TextBox)(f, "txt5color").Text = "12.34"
+        Assert.Equal("変換できない値です。", ClickMsg(f, "AC_COLOR5"))
+        Assert.Equal("-99,-99,-99,-99,-99", Bands(f, "uCtrl5color"))
         f.Close()
     End Sub
 

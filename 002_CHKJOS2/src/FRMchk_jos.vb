@@ -340,7 +340,7 @@ Public Class FRMchk_jos
             Case "銀、黒"
                 ANS_AR_RK.Text = "KC"
             Case "金、灰"
-                ANS_AR_RK.Text = "KC"
+                ANS_AR_RK.Text = "JR"
             Case "赤、黒"
                 ANS_AR_RK.Text = "GC"
             Case "黒、白"
@@ -349,6 +349,8 @@ Public Class FRMchk_jos
                 ANS_AR_RK.Text = "KS"
             Case "銀、灰"
                 ANS_AR_RK.Text = "KR"
+            Case "黒、灰"
+                ANS_AR_RK.Text = "MR"
             Case "黒、黒"
                 ANS_AR_RK.Text = "MC"
             Case "金、紫"
@@ -688,8 +690,8 @@ Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4c
     ''' <summary>
     ''' Reverse lookup: turns the typed value and unit into band digits plus a multiplier exponent
     ''' for the band control. Mode 5 fills three digit bands, any other mode two. The value is
-    ''' rejected when it needs a nonzero digit past the bands before any decimal point, more than
-    ''' two fraction digits, or an exponent above 9.
+    ''' rejected when it needs a nonzero digit past the bands, more than two fraction digits, or an
+    ''' exponent above 9.
     ''' </summary>
     Private Function DISP_TEIKOtoColor(ByVal intCOLORmode As Int32) As Boolean
 
@@ -809,8 +811,8 @@ Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4c
             ' 047 x 10^-1.
             For idx = 0 To chrAY.GetUpperBound(0)
                 ' The first three digits become bands. Past them each zero adds one to the
-                ' exponent, e.g. "4700" gives 4,7,0 and exponent 1. A nonzero digit there ends
-                ' with an error only while no point has been seen (cntKETA = -1).
+                ' exponent, e.g. "4700" gives 4,7,0 and exponent 1. A nonzero digit there cannot
+                ' be shown and ends with an error, e.g. "12.34" or "1.234".
                 If cnt < 3 Then
                     If IsNumeric(chrAY(idx).ToString) Then
                         intCHK(cnt) = CInt(chrAY(idx).ToString)
@@ -825,10 +827,8 @@ Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4c
                     If CInt(chrAY(idx).ToString) = 0 Then
                         cnt_sairyookin = cnt_sairyookin + 1
                     Else
-                        If cntKETA = -1 Then
-                            Call CHGerr(uCtrl5color)
-                            Exit Function
-                        End If
+                        Call CHGerr(uCtrl5color)
+                        Exit Function
                     End If
                 End If
             Next
