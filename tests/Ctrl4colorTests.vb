@@ -30,6 +30,8 @@ Public Class Ctrl4colorTests
         c.MP5colorMODE = False
         Assert.False(Ctl(Of PictureBox)(c, "PIC4_color5").Visible)
         Assert.False(Ctl(Of Label)(c, "labColor5").Visible)
+        c.MPdispMOJI = True
+        Assert.False(Ctl(Of Label)(c, "labColor5").Visible)
         Assert.StartsWith("第4色", Ctl(Of Label)(c, "lbltyui").Text)
         Assert.True(Ctl(Of Label)(c, "lbltyui").Visible)
         c.MPSETUMEI = False

@@ -44,7 +44,7 @@ Public Class ctrl4color
         Else
             PIC4_color5.Visible = True
             panTIKOUKI.Width = 85
-            labColor5.Visible = True
+            labColor5.Visible = blndisMOJI
             If blnSETUMEI Then
                 lbltyui.Text = "第5色は抵抗値には関係ないため" & vbCrLf & "固定色としています。"
                 lbltyui.Visible = True
@@ -174,7 +174,7 @@ Public Class ctrl4color
             labColor2.Visible = blndisMOJI
             labColor3.Visible = blndisMOJI
             labColor4.Visible = blndisMOJI
-            labColor5.Visible = blndisMOJI
+            labColor5.Visible = blndisMOJI And bln5mode
             If blndisMOJI Then
                 ' 250 leaves room for the name labels, which start at x 95; 95 keeps only the
                 ' stripe panel.
@@ -204,8 +204,7 @@ Public Class ctrl4color
         MP4color4 = -99
         MP4color5 = -99
         MPdispMOJI = True
-        ' MPdispMOJI makes all five labels visible, so the band mode is applied after it to decide
-        ' the fifth label.
+        ' The fifth label shows only when both the names and the fifth band are on.
         MP5colorMODE = True
     End Sub
 
