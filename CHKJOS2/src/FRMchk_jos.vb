@@ -63,10 +63,6 @@ Public Class FRMchk_jos
         End With
 
         '４色用コンボボックスデータ設定１つめ
-        Cmlist_4color_1 = New ArrayList()
-        Cmlist_4color_2 = New ArrayList()
-        Cmlist_4color_3 = New ArrayList()
-
         ' Each picker gets its own copy, because controls bound to the same list share one
         ' CurrencyManager and would move together. The clone is shallow, so the clsLISTdata items
         ' are shared.
@@ -131,11 +127,6 @@ Public Class FRMchk_jos
         End With
 
         '５色用コンボボックスデータ設定１つめ
-        Cmlist_5color_1 = New ArrayList()
-        Cmlist_5color_2 = New ArrayList()
-        Cmlist_5color_3 = New ArrayList()
-        Cmlist_5color_4 = New ArrayList()
-
         Cmlist_5color_1 = CType(Cmlist_4color.Clone(), ArrayList)
         Cmlist_5color_2 = CType(Cmlist_4color.Clone(), ArrayList)
         Cmlist_5color_3 = CType(Cmlist_4color.Clone(), ArrayList)
@@ -179,10 +170,10 @@ Public Class FRMchk_jos
         End With
 
         '４ＣＨＩＰ用コンボボックスデータ設定１つめ
-        Dim Cmlist4chip_1 As New ArrayList()
-        Dim Cmlist4chip_2 As New ArrayList()
-        Dim Cmlist4chip_3 As New ArrayList()
-        Dim Cmlist4chip_4 As New ArrayList()
+        Dim Cmlist4chip_1 As ArrayList
+        Dim Cmlist4chip_2 As ArrayList
+        Dim Cmlist4chip_3 As ArrayList
+        Dim Cmlist4chip_4 As ArrayList
 
         Cmlist4chip_1 = CType(Cmlist_4chip0.Clone(), ArrayList)
         Cmlist4chip_2 = CType(Cmlist_4chip0.Clone(), ArrayList)
@@ -218,8 +209,8 @@ Public Class FRMchk_jos
             .Add(New clsLISTdata(3, "ＧΩ")) 'GΩ
         End With
 
-        Dim cmdList_4chip1 As New ArrayList
-        Dim cmdList_4chip2 As New ArrayList
+        Dim cmdList_4chip1 As ArrayList
+        Dim cmdList_4chip2 As ArrayList
         cmdList_4chip1 = CType(intCmlist_4chip.Clone(), ArrayList)
         cmdList_4chip2 = CType(intCmlist_4chip.Clone(), ArrayList)
         cmbRtani4.DataSource = cmdList_4chip1
@@ -270,7 +261,7 @@ Public Class FRMchk_jos
 
         Select Case True
             Case (ans_data >= 0 And ans_data < 1000)
-                ANS_AR.Text = ans_data / 1 & "Ω"
+                ANS_AR.Text = ans_data & "Ω"
             Case (ans_data >= 1000 And ans_data < dblMega)
                 ANS_AR.Text = ans_data / 1000 & "KΩ"
             Case (ans_data >= dblMega And ans_data < 1000000000)
@@ -496,7 +487,7 @@ Public Class FRMchk_jos
             ' Keeps the selection this result was computed from, so SelectionChangeCommitted can
             ' clear ANS_CR4 when a digit changes. Only slots 0-2 are written here; slot 3 keeps
             ' what CR4SUM last stored.
-            intCmb_4chip_SAVEindex(c) = CInt(mpCmb_4chip.SelectedIndex)
+            intCmb_4chip_SAVEindex(c) = mpCmb_4chip.SelectedIndex
 
             '選択した項目によってデータをセットする
             If mpCmb_4chip.SelectedValue = "L" Then blnMEGA_FLG = True
@@ -527,7 +518,7 @@ Public Class FRMchk_jos
         ' The largest 3-digit reading, 99 x 10^9, stays under 1e12, so one case always matches.
         Select Case True
             Case (answer >= 0 And answer < 1000)
-                ANS_CR4.Text = answer / 1 & "Ω"
+                ANS_CR4.Text = answer & "Ω"
             Case (answer >= 1000 And answer < dblMega)
                 ANS_CR4.Text = answer / 1000 & "KΩ"
             Case (answer >= dblMega And answer < 1000000000)
@@ -590,7 +581,7 @@ Public Class FRMchk_jos
         For c = 0 To 3
             idCmb_4chip = "Cmb_4chip" + (c + 1).ToString
             mpCmb_4chip = CType(grpChip4.Controls(idCmb_4chip), System.Windows.Forms.ComboBox)
-            intCmb_4chip_SAVEindex(c) = CInt(mpCmb_4chip.SelectedIndex)
+            intCmb_4chip_SAVEindex(c) = mpCmb_4chip.SelectedIndex
 
             '選択した項目によってデータをセットする
             If mpCmb_4chip.SelectedValue = "L" Then blnMEGA_FLG = True
@@ -643,9 +634,7 @@ Public Class FRMchk_jos
     Private Sub Cmb_4chip2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmb_4chip2.SelectionChangeCommitted, _
 Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4chip1.SelectionChangeCommitted
         Dim intidx As Int32
-        intidx = CInt(Microsoft.VisualBasic.Right(sender.Name.ToString, 1)) - 1
-        Dim strIdxValue As String
-        strIdxValue = sender.SelectedValue
+        intidx = CInt(Microsoft.VisualBasic.Right(sender.Name, 1)) - 1
         ' A result is cleared once a digit moves away from the value it was computed from; picking
         ' the same index again keeps it.
         If intCmb_4chip_SAVEindex(intidx) <> sender.SelectedIndex Then
@@ -733,7 +722,7 @@ Cmb_4chip4.SelectionChangeCommitted, Cmb_4chip3.SelectionChangeCommitted, Cmb_4c
             Case 1
                 longtani = 1000
             Case 2
-                longtani = 1000000
+                longtani = dblMega
             Case 3
                 longtani = 1000000000
         End Select
