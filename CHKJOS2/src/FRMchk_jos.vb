@@ -198,10 +198,10 @@ Public Class FRMchk_jos
 
         ReDim intCmb_3chip_SAVEindex(2)
 
-        '4ChipＣＨＩＰ用コンボボックスデータ設定
-        Dim intCmlist_4chip As New ArrayList
+        '単位用コンボボックスデータ設定
+        Dim Cmlist_tani As New ArrayList
 
-        With intCmlist_4chip
+        With Cmlist_tani
             ' DISP_TEIKOtoColor reads these values 0-3 as the unit scale.
             .Add(New clsLISTdata(0, "Ω"))
             .Add(New clsLISTdata(1, "ＫΩ"))
@@ -209,15 +209,15 @@ Public Class FRMchk_jos
             .Add(New clsLISTdata(3, "ＧΩ")) 'GΩ
         End With
 
-        Dim cmdList_4chip1 As ArrayList
-        Dim cmdList_4chip2 As ArrayList
-        cmdList_4chip1 = CType(intCmlist_4chip.Clone(), ArrayList)
-        cmdList_4chip2 = CType(intCmlist_4chip.Clone(), ArrayList)
-        cmbRtani4.DataSource = cmdList_4chip1
+        Dim Cmlist_tani4 As ArrayList
+        Dim Cmlist_tani5 As ArrayList
+        Cmlist_tani4 = CType(Cmlist_tani.Clone(), ArrayList)
+        Cmlist_tani5 = CType(Cmlist_tani.Clone(), ArrayList)
+        cmbRtani4.DataSource = Cmlist_tani4
         cmbRtani4.DisplayMember = "LISTName"
         cmbRtani4.ValueMember = "LISTVALUE"
 
-        cmbRtani5.DataSource = cmdList_4chip2
+        cmbRtani5.DataSource = Cmlist_tani5
         cmbRtani5.DisplayMember = "LISTName"
         cmbRtani5.ValueMember = "LISTVALUE"
 
